@@ -1,0 +1,61 @@
+Imports System.IO
+
+Public Class Form1
+
+    Private Sub search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchButt.Click
+        Dim myProcess As New Process
+        myProcess.StartInfo.FileName = My.Application.Info.DirectoryPath & "\findSp.exe"
+        myProcess.StartInfo.WorkingDirectory = Chr(34) & pathDir.Text & Chr(34)
+
+        System.IO.Directory.SetCurrentDirectory(pathDir.Text)
+
+        ' Removing the old comb_out.txt means any file left after the run comes from this run.
+        Try             'delete the comb file (it doesn't exist if first run)
+            System.IO.File.Delete(pathDir.Text & "\comb_out.txt")
+        Catch ex1 As Exception
+        End Try
+
+        ' Bounds are whole percentages and findSp.exe receives fractions, for example 30 becomes
+        ' 0.3 and 10 becomes 0.1.
+        myProcess.StartInfo.Arguments = Chr(34) & pathDir.Text & Chr(34) & " " & nspVal.Value & " " & (upVal.Value / 100) & " " _
+                                        & (lowVal.Value / 100) & " " & tiVal.Value & " " & teVal.Value _
+                                        & " " & "SPETTRO_INPUT.txt" & " " & startVal.Value & " " & endVal.Value & " " & "data.txt"
+
+        myProcess.Start()
+        ' Blocks the window until the search ends, so combos opens only after the run has
+        ' finished.
+        myProcess.WaitForExit()
+
+
+        combos.ShowDialog()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        FolderBrowserDialog1.ShowDialog()
+        pathDir.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Either executable is enough to count as the REXEL folder.
+        If (Not File.Exists(My.Application.Info.DirectoryPath & "\rexel.exe")) And (Not File.Exists(My.Application.Info.DirectoryPath & "\rexel_disp.exe")) Then
+            MsgBox("Warning: you're not running this program from the REXEL folder." & Chr(13) & Chr(10) & "Please insert the full REXEL path in the dialog.")
+        Else
+            pathDir.Text = My.Application.Info.DirectoryPath
+            Dim rr As StreamReader
+            ' RIC_SPEC.txt holds the lower bound on its first line and the upper bound on its
+            ' second, both whole percentages from 1 to 100.
+            rr = New StreamReader(pathDir.Text & "\RIC_SPEC.txt", True)
+            lowVal.Value = CInt(rr.ReadLine())
+            upVal.Value = CInt(rr.ReadLine())
+            rr.Close()
+        End If
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        combos.ShowDialog()
+    End Sub
+End Class
