@@ -5,7 +5,7 @@ Public Class Form1
     Private Sub search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchButt.Click
         Dim myProcess As New Process
         myProcess.StartInfo.FileName = My.Application.Info.DirectoryPath & "\findSp.exe"
-        myProcess.StartInfo.WorkingDirectory = Chr(34) & pathDir.Text & Chr(34)
+        myProcess.StartInfo.WorkingDirectory = pathDir.Text
 
         System.IO.Directory.SetCurrentDirectory(pathDir.Text)
 

@@ -3,6 +3,7 @@ Public listc As New List(Of String)
 
 Private Sub combos_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
     clist.Items.Clear()
+    listc.Clear()
     ' This exits before reading or deleting anything, which leaves the list empty.
     If Form1.pathDir.Text = "" Then MsgBox("Please set the REXEL path first.") : Exit Sub
     'elimina tutte le comb esistenti: nota che va fatto qui e non al momento della specifica in quanto le comb esistenti potevano anche non esistere più per estrazioni successive
@@ -36,7 +37,7 @@ Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Event
     sw.Close()
     'esegue estrazione della combo comb#
     Dim p As New Process
-    p.StartInfo.WorkingDirectory = """" & Form1.pathDir.Text & """"
+    p.StartInfo.WorkingDirectory = Form1.pathDir.Text
     p.StartInfo.FileName = My.Application.Info.DirectoryPath & "\estraiSismi2.exe"
     p.StartInfo.Arguments = """" & Form1.pathDir.Text & "\comb" & clist.SelectedItem.replace("combo ", "") & ".csv" & """"
     p.Start()
