@@ -16,9 +16,10 @@ Public Class Form1
         End Try
 
         ' Bounds are whole percentages and findSp.exe receives fractions, for example 30 becomes
-        ' 0.3 and 10 becomes 0.1.
-        myProcess.StartInfo.Arguments = Chr(34) & pathDir.Text & Chr(34) & " " & nspVal.Value & " " & (upVal.Value / 100) & " " _
-                                        & (lowVal.Value / 100) & " " & tiVal.Value & " " & teVal.Value _
+        ' 0.3 and 10 becomes 0.1; fractions and periods are written with a point in any culture.
+        Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        myProcess.StartInfo.Arguments = Chr(34) & pathDir.Text & Chr(34) & " " & nspVal.Value & " " & (upVal.Value / 100).ToString(inv) & " " _
+                                        & (lowVal.Value / 100).ToString(inv) & " " & tiVal.Value.ToString(inv) & " " & teVal.Value.ToString(inv) _
                                         & " " & "SPETTRO_INPUT.txt" & " " & startVal.Value & " " & endVal.Value & " " & "data.txt"
 
         myProcess.Start()

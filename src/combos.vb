@@ -17,9 +17,13 @@ Private Sub combos_Load(sender As Object, e As System.EventArgs) Handles MyBase.
         listc.Add(sr.ReadLine())
         Dim buffer() As String
         buffer = listc(k).Split(";".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
-        ' A first field of "OK 3" becomes the item "combo 3"; lines with no fields are not listed.
-        If buffer.Length > 0 AndAlso Not buffer(0) = "" Then clist.Items.Add("combo " & buffer(0).Replace("OK ", ""))
-        k = k + 1
+        ' A first field of "OK 3" becomes the item "combo 3"; lines with no fields are neither listed nor kept.
+        If buffer.Length > 0 AndAlso Not buffer(0) = "" Then
+            clist.Items.Add("combo " & buffer(0).Replace("OK ", ""))
+            k = k + 1
+        Else
+            listc.RemoveAt(k)
+        End If
     End While
     sr.Close()
     subs1 = ch1.GetDirectories("comb*")

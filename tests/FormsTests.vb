@@ -103,12 +103,19 @@ Public Class FormsTests
         main.upVal.Value = 30
         Assert.Equal({"OK 1;R2;R3;", "OK 2;R2;R4;", "OK 3;R2;R5;", "OK 4;R3;R4;", "OK 5;R3;R5;"}, OpenFound(main.searchButt))
         main.upVal.Value = 10
-        Assert.Equal({"OK 1;R2;R3;", "OK 2;R2;R4;"}, OpenFound(main.searchButt))
+        ' A culture with a decimal comma passes the same bounds and periods.
+        Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Try
+            Assert.Equal({"OK 1;R2;R3;", "OK 2;R2;R4;"}, OpenFound(main.searchButt))
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
     Public Sub ExtractWritesTheChosenCombinationAndItsRecords()
-        File.WriteAllLines(Path.Combine(rexelDir, "combo1.csv"), {"OK 1;R1;R2;", "OK 2;R3;R5;"})
+        File.WriteAllLines(Path.Combine(rexelDir, "combo1.csv"), {"OK 1;R1;R2;", "", "OK 2;R3;R5;"})
         File.Delete(Path.Combine(rexelDir, "comb2.csv"))
         Dim seen As List(Of String) = Nothing
         WhenDialog(Sub(c)
