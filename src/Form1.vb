@@ -18,7 +18,7 @@ Public Class Form1
         ' Bounds are whole percentages and findSp.exe receives fractions, for example 30 becomes
         ' 0.3 and 10 becomes 0.1; fractions and periods are written with a point in any culture.
         Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
-        myProcess.StartInfo.Arguments = Chr(34) & pathDir.Text & Chr(34) & " " & nspVal.Value & " " & (upVal.Value / 100).ToString(inv) & " " _
+        myProcess.StartInfo.Arguments = ControlChars.Quote & pathDir.Text & ControlChars.Quote & " " & nspVal.Value & " " & (upVal.Value / 100).ToString(inv) & " " _
                                         & (lowVal.Value / 100).ToString(inv) & " " & tiVal.Value.ToString(inv) & " " & teVal.Value.ToString(inv) _
                                         & " " & "SPETTRO_INPUT.txt" & " " & startVal.Value & " " & endVal.Value & " " & "data.txt"
 
@@ -40,7 +40,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Either executable is enough to count as the REXEL folder.
         If (Not File.Exists(My.Application.Info.DirectoryPath & "\rexel.exe")) And (Not File.Exists(My.Application.Info.DirectoryPath & "\rexel_disp.exe")) Then
-            MsgBox("Warning: you're not running this program from the REXEL folder." & Chr(13) & Chr(10) & "Please insert the full REXEL path in the dialog.")
+            MsgBox("Warning: you're not running this program from the REXEL folder." & vbCrLf & "Please insert the full REXEL path in the dialog.")
         Else
             pathDir.Text = My.Application.Info.DirectoryPath
             Dim rr As StreamReader
