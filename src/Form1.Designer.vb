@@ -43,9 +43,9 @@ Partial Class Form1
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.pathDir = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.browseButt = New System.Windows.Forms.Button()
+        Me.exitButt = New System.Windows.Forms.Button()
+        Me.openCombosButt = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         CType(Me.endVal, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.startVal, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -283,44 +283,44 @@ Partial Class Form1
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "REXEL path:"
         '
-        'Button2
+        'browseButt
         '
-        Me.Button2.Location = New System.Drawing.Point(297, 34)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(36, 19)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "..."
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.browseButt.Location = New System.Drawing.Point(297, 34)
+        Me.browseButt.Margin = New System.Windows.Forms.Padding(2)
+        Me.browseButt.Name = "browseButt"
+        Me.browseButt.Size = New System.Drawing.Size(36, 19)
+        Me.browseButt.TabIndex = 3
+        Me.browseButt.Text = "..."
+        Me.browseButt.UseVisualStyleBackColor = True
         '
-        'Button1
+        'exitButt
         '
-        Me.Button1.Location = New System.Drawing.Point(254, 266)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 28)
-        Me.Button1.TabIndex = 17
-        Me.Button1.Text = "Exit"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.exitButt.Location = New System.Drawing.Point(254, 266)
+        Me.exitButt.Margin = New System.Windows.Forms.Padding(2)
+        Me.exitButt.Name = "exitButt"
+        Me.exitButt.Size = New System.Drawing.Size(75, 28)
+        Me.exitButt.TabIndex = 17
+        Me.exitButt.Text = "Exit"
+        Me.exitButt.UseVisualStyleBackColor = True
         '
-        'Button3
+        'openCombosButt
         '
-        Me.Button3.Location = New System.Drawing.Point(23, 266)
-        Me.Button3.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(115, 28)
-        Me.Button3.TabIndex = 18
-        Me.Button3.Text = "Open found combos"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.openCombosButt.Location = New System.Drawing.Point(23, 266)
+        Me.openCombosButt.Margin = New System.Windows.Forms.Padding(2)
+        Me.openCombosButt.Name = "openCombosButt"
+        Me.openCombosButt.Size = New System.Drawing.Size(115, 28)
+        Me.openCombosButt.TabIndex = 18
+        Me.openCombosButt.Text = "Open found combos"
+        Me.openCombosButt.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(351, 305)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.openCombosButt)
+        Me.Controls.Add(Me.exitButt)
+        Me.Controls.Add(Me.browseButt)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.pathDir)
         Me.Controls.Add(Me.GroupBox1)
@@ -350,7 +350,7 @@ Partial Class Form1
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents pathDir As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents browseButt As System.Windows.Forms.Button
     Friend WithEvents lowVal As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
@@ -365,7 +365,7 @@ Partial Class Form1
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents endVal As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents exitButt As System.Windows.Forms.Button
+    Friend WithEvents openCombosButt As System.Windows.Forms.Button
 
 End Class

@@ -32,7 +32,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browseButt.Click
         FolderBrowserDialog1.ShowDialog()
         pathDir.Text = FolderBrowserDialog1.SelectedPath
     End Sub
@@ -52,11 +52,11 @@ Public Class Form1
             rr.Close()
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitButt.Click
         Me.Close()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub openCombos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openCombosButt.Click
         combos.ShowDialog()
     End Sub
 End Class

@@ -23,9 +23,9 @@ Partial Class combos
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.extractButt = New System.Windows.Forms.Button()
         Me.clist = New System.Windows.Forms.ListBox()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.exitButt = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -37,14 +37,14 @@ Partial Class combos
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Select the combination to extract"
         '
-        'Button1
+        'extractButt
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 129)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.extractButt.Location = New System.Drawing.Point(16, 129)
+        Me.extractButt.Name = "extractButt"
+        Me.extractButt.Size = New System.Drawing.Size(75, 23)
+        Me.extractButt.TabIndex = 1
+        Me.extractButt.Text = "OK"
+        Me.extractButt.UseVisualStyleBackColor = True
         '
         'clist
         '
@@ -54,23 +54,23 @@ Partial Class combos
         Me.clist.Size = New System.Drawing.Size(159, 95)
         Me.clist.TabIndex = 2
         '
-        'Button2
+        'exitButt
         '
-        Me.Button2.Location = New System.Drawing.Point(100, 129)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "Exit"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.exitButt.Location = New System.Drawing.Point(100, 129)
+        Me.exitButt.Name = "exitButt"
+        Me.exitButt.Size = New System.Drawing.Size(75, 23)
+        Me.exitButt.TabIndex = 3
+        Me.exitButt.Text = "Exit"
+        Me.exitButt.UseVisualStyleBackColor = True
         '
         'combos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(191, 164)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.exitButt)
         Me.Controls.Add(Me.clist)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.extractButt)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "combos"
@@ -81,7 +81,7 @@ Partial Class combos
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents extractButt As System.Windows.Forms.Button
     Friend WithEvents clist As System.Windows.Forms.ListBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents exitButt As System.Windows.Forms.Button
 End Class

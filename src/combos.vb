@@ -33,7 +33,7 @@ Private Sub combos_Load(sender As Object, e As System.EventArgs) Handles MyBase.
     Next m
 End Sub
 
-Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+Private Sub extract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles extractButt.Click
     If clist.SelectedIndex < 0 Then Exit Sub
     'crea file combo x#
     Dim sw As New System.IO.StreamWriter(Form1.pathDir.Text & "\comb" & clist.SelectedItem.replace("combo ", "") & ".csv", False)
@@ -51,7 +51,7 @@ Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Event
     MsgBox("Records extracted in " & Form1.pathDir.Text & "\comb" & clist.SelectedItem.replace("combo ", ""))
 End Sub
 
-Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+Private Sub exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitButt.Click
     Me.Close()
 End Sub
 End Class

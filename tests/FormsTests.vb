@@ -52,7 +52,7 @@ Public Class FormsTests
         WhenDialog(Sub(c)
                        lines.AddRange(c.listc)
                        Assert.Equal(c.listc.Select(Function(l) "combo " & l.Split(" "c, ";"c)(1)), c.clist.Items.Cast(Of String))
-                       c.Button2.PerformClick()
+                       c.exitButt.PerformClick()
                    End Sub)
         button.PerformClick()
         Return lines
@@ -83,13 +83,13 @@ Public Class FormsTests
         main.FolderBrowserDialog1.SelectedPath = chosen
         main.pathDir.Text = ""
         WhenOpen(Function(f) f.Text = "Browse For Folder", Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick())
-        main.Button2.PerformClick()
+        main.browseButt.PerformClick()
         Assert.Equal(chosen, main.pathDir.Text)
     End Sub
 
     <Fact>
     Public Sub ExitClosesTheMainWindow()
-        Start().Button1.PerformClick()
+        Start().exitButt.PerformClick()
         Assert.True(main.IsDisposed)
     End Sub
 
@@ -120,14 +120,14 @@ Public Class FormsTests
         Dim seen As List(Of String) = Nothing
         WhenDialog(Sub(c)
                        seen = WhenMessage()
-                       c.Button1.PerformClick()
+                       c.extractButt.PerformClick()
                        Assert.False(File.Exists(Path.Combine(rexelDir, "comb2.csv")))
                        Assert.Empty(seen)
                        c.clist.SelectedIndex = 1
-                       c.Button1.PerformClick()
+                       c.extractButt.PerformClick()
                        c.Close()
                    End Sub)
-        Start().Button3.PerformClick()
+        Start().openCombosButt.PerformClick()
         Assert.Equal({"OK 2;R3;R5;"}, File.ReadAllLines(Path.Combine(rexelDir, "comb2.csv")))
         Dim data As String() = File.ReadAllLines(Path.Combine(rexelDir, "data.txt"))
         Assert.Equal({"R3.txt", "R5.txt"}, Directory.GetFiles(Path.Combine(rexelDir, "comb2")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
@@ -138,7 +138,7 @@ Public Class FormsTests
     <Fact>
     Public Sub OpeningAgainListsTheNewFileAndDropsOldCombFolders()
         File.WriteAllLines(Path.Combine(rexelDir, "combo1.csv"), {"OK 1;R1;R2;", "OK 2;R3;R4;"})
-        Assert.Equal({"OK 1;R1;R2;", "OK 2;R3;R4;"}, OpenFound(Start().Button3))
+        Assert.Equal({"OK 1;R1;R2;", "OK 2;R3;R4;"}, OpenFound(Start().openCombosButt))
         File.WriteAllLines(Path.Combine(rexelDir, "combo1.csv"), {"OK 7;R5;R6;", "OK 8;R1;R7;", "OK 9;R2;R3;"})
         Directory.CreateDirectory(Path.Combine(rexelDir, "comb4"))
         File.WriteAllText(Path.Combine(rexelDir, "comb4", "R1.txt"), "R1")
@@ -147,10 +147,10 @@ Public Class FormsTests
         WhenDialog(Sub(c)
                        c.clist.SelectedIndex = 0
                        WhenMessage()
-                       c.Button1.PerformClick()
+                       c.extractButt.PerformClick()
                        c.Close()
                    End Sub)
-        main.Button3.PerformClick()
+        main.openCombosButt.PerformClick()
         Assert.Equal({"OK 7;R5;R6;"}, File.ReadAllLines(Path.Combine(rexelDir, "comb7.csv")))
         Assert.False(Directory.Exists(Path.Combine(rexelDir, "comb4")))
         Assert.True(File.Exists(Path.Combine(rexelDir, "comb4.csv")))
@@ -164,7 +164,7 @@ Public Class FormsTests
                                                                        items = c.clist.Items.Count
                                                                        c.Close()
                                                                    End Sub))
-        main.Button3.PerformClick()
+        main.openCombosButt.PerformClick()
         Assert.Equal({"Please set the REXEL path first."}, seen)
         Assert.Equal(0, items)
     End Sub
