@@ -7,8 +7,8 @@ Private Sub combos_Load(sender As Object, e As System.EventArgs) Handles MyBase.
     ' This exits before reading or deleting anything, which leaves the list empty.
     If Form1.pathDir.Text = "" Then MsgBox("Please set the REXEL path first.") : Exit Sub
     'elimina tutte le comb esistenti: nota che va fatto qui e non al momento della specifica in quanto le comb esistenti potevano anche non esistere più per estrazioni successive
-    Dim ch1 As New System.IO.DirectoryInfo(Form1.pathDir.Text)
-    Dim subs1 As System.IO.DirectoryInfo()
+    Dim rexelDir As New System.IO.DirectoryInfo(Form1.pathDir.Text)
+    Dim combDirs As System.IO.DirectoryInfo()
     Dim m As System.IO.DirectoryInfo
     Dim sr As New System.IO.StreamReader(Form1.pathDir.Text & "\combo1.csv", True)
     Dim k As Integer
@@ -26,8 +26,8 @@ Private Sub combos_Load(sender As Object, e As System.EventArgs) Handles MyBase.
         End If
     End While
     sr.Close()
-    subs1 = ch1.GetDirectories("comb*")
-    For Each m In subs1
+    combDirs = rexelDir.GetDirectories("comb*")
+    For Each m In combDirs
         ' Each folder is deleted together with all of its contents.
         System.IO.Directory.Delete(m.FullName, True)
     Next m
